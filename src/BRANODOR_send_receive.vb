@@ -1402,4 +1402,29 @@ Module BRANODOR_send_receive
         TorreZo.FHSSmask7.Value = get_E2data8(113, XFADE)
     End Sub
 
+    ''' <summary>
+    ''' Waits the given number of milliseconds; the serial exchanges use it to let the radio answer.
+    ''' </summary>
+    Public Sub delay_ms(ByVal ms As Integer)
+        System.Threading.Thread.Sleep(ms)
+    End Sub
+
+    ' Byte number index (0 = lowest) of value
+    Public Function Make8(ByVal value As Long, ByVal index As Byte) As Byte
+        Return CByte((value >> (8 * index)) And &HFF)
+    End Function
+
+    Public Function Make16(ByVal msb As Byte, ByVal lsb As Byte) As UInt16
+        Return CUShort(msb) * 256US + lsb
+    End Function
+
+    Public Function Make32(ByVal byte3 As Byte, ByVal byte2 As Byte, ByVal byte1 As Byte, ByVal byte0 As Byte) As UInt32
+        Return ((CUInt(byte3) * 256UI + byte2) * 256UI + byte1) * 256UI + byte0
+    End Function
+
+    ' Keeps value within min to max
+    Public Function LimitRange(ByVal value As Integer, ByVal min As Integer, ByVal max As Integer) As Integer
+        Return Math.Max(min, Math.Min(max, value))
+    End Function
+
 End Module
