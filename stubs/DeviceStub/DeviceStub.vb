@@ -17,8 +17,16 @@ Module DeviceStub
         LoadEeprom(args(1))
         PortIn = New FileStream(args(0), FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
         PortOut = New FileStream(args(0), FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
-        Dim text As New StringBuilder
         Log("ready on " & args(0))
+        Try
+            Serve()
+        Catch ex As IOException
+            Log("port closed")
+        End Try
+    End Sub
+
+    Sub Serve()
+        Dim text As New StringBuilder
         Do
             Dim value As Byte = ReadByte()
             If value = &HAA Then
