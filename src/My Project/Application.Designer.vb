@@ -21,5 +21,9 @@ Namespace My
         Protected Overrides Sub OnCreateSplashScreen()
             Me.SplashScreen = Global.TorreZo.SplashScreen1
         End Sub
+
+        Private Sub MyApplication_Shutdown(sender As Object, e As EventArgs) Handles Me.Shutdown
+            If Me.SaveMySettingsOnExit Then My.Settings.Save()
+        End Sub
     End Class
 End Namespace

@@ -47,14 +47,18 @@ Public Class StandIn
         If Not Saw(start) Then Assert.Fail("The stand-in printed no " & start & " but:" & vbLf & String.Join(vbLf, Lines))
     End Sub
 
+    ' Stops the stand-in program; the pseudo-terminal pair stays until Dispose
     Public Sub [Stop]()
-        For Each running In Processes
-            If Not running.HasExited Then running.Kill()
-            running.WaitForExit()
-        Next
+        Kill(Processes(1))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        [Stop]()
+        Processes.ForEach(AddressOf Kill)
+        File.Delete(Port)
+    End Sub
+
+    Private Shared Sub Kill(running As Process)
+        If Not running.HasExited Then running.Kill()
+        running.WaitForExit()
     End Sub
 End Class
