@@ -141,6 +141,60 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    ' Stops the stand-in and answers on its end of the pair instead: each read request gets the
+    ' reply made of it, writes get none. Gives the count of requests taken.
+    Private Function AnswerInstead(device As StandIn, reply As Func(Of Byte(), Byte())) As Func(Of Integer)
+        device.Stop()
+        Dim requests = 0
+        Dim input As New FileStream(device.Far, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+        Dim output As New FileStream(device.Far, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+        Dim worker As New Thread(Sub()
+                                     Try
+                                         Do
+                                             Dim packet = Enumerable.Range(0, 6).Select(Function(i) CByte(input.ReadByte())).ToArray()
+                                             Interlocked.Increment(requests)
+                                             If packet(4) = 0 Then output.Write(reply(packet), 0, 5) : output.Flush()
+                                         Loop
+                                     Catch ex As IOException
+                                     End Try
+                                 End Sub) With {.IsBackground = True}
+        worker.Start()
+        Return Function() requests
+    End Function
+
+    <Fact>
+    Public Sub AReplyWithABadChecksumIsRetriedThenFails()
+        Using device As New StandIn
+            OnForm(Sub(form)
+                       Connect(form)
+                       Dim requests = AnswerInstead(device, Function(request) New Byte() {&HAA, 177, request(2), 4, 0})
+                       form.ReadRetries.Value = 3
+                       ReadDevice(form)
+                       Assert.Equal(3, requests())
+                       Assert.Equal(COM_ERROR, ComErrors)
+                       Assert.Equal("Not Connected", form.ComStatus.Text)
+                       Assert.Equal("[type not set]", form.DevType.Text)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnIDThatDoesNotReadBackFails()
+        Using device As New StandIn
+            OnForm(Sub(form)
+                       Connect(form)
+                       ' A device that keeps no write: every byte reads back as 0
+                       AnswerInstead(device, Function(request) New Byte() {&HAA, 177, request(2), 0, CByte(((&HAA + 177 + request(2)) And 255) Xor 255)})
+                       form.E2WriteTime.Value = 10
+                       form.UpDwnID0.Value = &H1111
+                       WriteIDs()
+                       Assert.Equal("FAIL", form.ID0conf.Text)
+                       Assert.Equal("0", form.ID0F.Text)
+                       Assert.Equal(COM_NO_ERRORS, ComErrors)
+                   End Sub)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EnableBoxesOpensWhatTheDeviceTypeHas()
         OnForm(Sub(form)

@@ -9,6 +9,7 @@ Public Class StandIn
 
     Public Const Port As String = "/dev/ttyUSB_TorreZoTest"
     Public ReadOnly Lines As New ConcurrentQueue(Of String)
+    Public ReadOnly Far As String = Path.Combine(Path.GetTempPath(), "torrezo-far-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Processes As New List(Of Process)
 
     Public Sub New()
@@ -16,12 +17,11 @@ Public Class StandIn
         Do Until Directory.Exists(Path.Combine(top, "stubs"))
             top = Path.GetDirectoryName(top.TrimEnd("/"c))
         Loop
-        Dim far = Path.Combine(Path.GetTempPath(), "torrezo-far-" & Guid.NewGuid().ToString("N"))
-        Start("socat", $"pty,raw,echo=0,link={Port} pty,raw,echo=0,link={far}")
-        Do Until File.Exists(far)
+        Start("socat", $"pty,raw,echo=0,link={Port} pty,raw,echo=0,link={Far}")
+        Do Until File.Exists(Far)
             Thread.Sleep(20)
         Loop
-        Start("mono", $"{top}/stubs/DeviceStub/bin/Debug/net48/DeviceStub.exe {far} {top}/stubs/device.txt")
+        Start("mono", $"{top}/stubs/DeviceStub/bin/Debug/net48/DeviceStub.exe {Far} {top}/stubs/device.txt")
         Assert.True(Saw("ready on"))
     End Sub
 
