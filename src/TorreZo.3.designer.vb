@@ -166,7 +166,6 @@ Partial Class TorreZo
         Me.butReadType.TabIndex = 1
         Me.butReadType.Text = "Read Device"
         Me.butReadType.UseVisualStyleBackColor = True
-        Me.butReadType.Visible = False
         '
         'UnitNumSettings
         '
@@ -176,7 +175,6 @@ Partial Class TorreZo
         Me.UnitNumSettings.Size = New System.Drawing.Size(40, 20)
         Me.UnitNumSettings.TabIndex = 7
         Me.UnitNumSettings.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.UnitNumSettings.Visible = False
         '
         'UNumLabel
         '
@@ -187,7 +185,6 @@ Partial Class TorreZo
         Me.UNumLabel.TabIndex = 6
         Me.UNumLabel.Text = "Unit"
         Me.UNumLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.UNumLabel.Visible = False
         '
         'DebugRec
         '

@@ -144,7 +144,7 @@ Partial Public Class TorreZo
         ConfigureRadio()
     End Sub
 
-    Private Sub rfType_Click(sender As Object, e As EventArgs) Handles rfType2400.Click, rfType900.Click
+    Private Sub rfType_Click(sender As Object, e As EventArgs) Handles rfType2400.Click, rfType900.Click, chkDemoMode.CheckedChanged
         rfCntlDisplay()
         ConfigureRadio()
     End Sub
@@ -156,6 +156,25 @@ Partial Public Class TorreZo
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
+
+    ' Reads, writes and actions go to the selected unit
+    Private Sub UnitNumSettings_ValueChanged(sender As Object, e As EventArgs) Handles UnitNumSettings.ValueChanged
+        UnitNum = UnitNumSettings.Value
+    End Sub
+
+    ' A type read or picked (Demo Mode) shows on the Settings tab and opens its boxes
+    Private Sub DevType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles DevType.SelectedIndexChanged
+        DevType2.Text = DevType.Text
+        If TxRx.SelectedIndex >= 0 Then EnableBoxes(DevType.SelectedIndex, TxRx.SelectedIndex)
+    End Sub
+
+    Private Sub butLoadIDfile_Click(sender As Object, e As EventArgs) Handles butLoadIDfile.Click
+        Using dialog As New OpenFileDialog
+            If dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+            ReadIDhash(dialog.FileName)
+        End Using
+        setResellerState()
+    End Sub
 
     Private Sub butReadType_Click(sender As Object, e As EventArgs) Handles butReadType.Click
         ReadDevice()
@@ -218,9 +237,7 @@ Partial Public Class TorreZo
     End Sub
 
     Private Sub butSetUnitNum_Click(sender As Object, e As EventArgs) Handles butSetUnitNum.Click
-        If Not PortReady() Then Exit Sub
-        UnitNum = UnitNumSettings.Value
-        WriteUnitNum()
+        If PortReady() Then WriteUnitNum()
     End Sub
 
     Private Sub ButWriteSettingsAdv_Click(sender As Object, e As EventArgs) Handles ButWriteSettingsAdv.Click
@@ -267,6 +284,20 @@ Partial Public Class TorreZo
         Dim channel As NumericUpDown = Controls.Find("dmxch" & fader, True)(0)
         level.Value = sender.Value
         dmxOut(channel.Value - 1) = sender.Value
+    End Sub
+
+    ' A level box moves its fader; a double-click on its number toggles it between 0 and full
+    Private Sub lev_ValueChanged(sender As Object, e As EventArgs) Handles lev1.ValueChanged, lev2.ValueChanged, lev3.ValueChanged, lev4.ValueChanged, lev5.ValueChanged, lev6.ValueChanged, lev7.ValueChanged, lev8.ValueChanged, lev9.ValueChanged, lev10.ValueChanged, lev11.ValueChanged, lev12.ValueChanged, lev13.ValueChanged, lev14.ValueChanged, lev15.ValueChanged, lev16.ValueChanged
+        CType(Controls.Find("slide" & sender.Name.Substring("lev".Length), True)(0), TrackBar).Value = sender.Value
+    End Sub
+
+    Private Sub JoinLevelBoxes(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono stacks Read Device under the tab row that it sits on
+        butReadType.BringToFront()
+        For fader = 1 To 16
+            Dim level As NumericUpDown = Controls.Find("lev" & fader, True)(0)
+            AddHandler level.Controls(1).DoubleClick, Sub() level.Value = If(level.Value = 0, level.Maximum, 0)
+        Next
     End Sub
 
     Private Sub dmxch_ValueChanged(sender As Object, e As EventArgs) Handles dmxch1.ValueChanged, dmxch2.ValueChanged, dmxch3.ValueChanged, dmxch4.ValueChanged, dmxch5.ValueChanged, dmxch6.ValueChanged, dmxch7.ValueChanged, dmxch8.ValueChanged, dmxch9.ValueChanged, dmxch10.ValueChanged, dmxch11.ValueChanged, dmxch12.ValueChanged, dmxch13.ValueChanged, dmxch14.ValueChanged, dmxch15.ValueChanged, dmxch16.ValueChanged

@@ -15,6 +15,7 @@ Public Class DeviceTests
                        ReadDevice(form)
                        Assert.Equal(COM_NO_ERRORS, ComErrors)
                        Assert.Equal("DMX4dim", form.DevType.Text)
+                       Assert.Equal("DMX4dim", form.DevType2.Text)
                        Assert.Equal("SN100001", form.SerNum.Text)
                        Assert.Equal("Stage Left", form.DevName.Text)
                        Assert.Equal(CDec(&H3456), form.UpDwnID2.Value)
@@ -36,13 +37,7 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub WritingIDsStoresBothCopiesAndReadsThemBack()
-        Dim folder = NewFolder()
-        OnForm(Sub(form)
-                   form.UpDwnID0.Value = &H1111
-                   form.UpDwnID1.Value = &H2222
-                   form.UpDwnID2.Value = &H3333
-                   form.WriteIDhash("rc4m.idh")
-               End Sub, folder)
+        Dim folder = SavedIDFile(&H1111, &H2222, &H3333)
         Using device As New StandIn
             OnForm(Sub(form)
                        Connect(form)
@@ -60,7 +55,7 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub SendSettingsAndUnitNumberChangeTheDevice()
+    Public Sub SendSettingsChangeTheDevice()
         Using device As New StandIn
             OnForm(Sub(form)
                        Connect(form)
@@ -75,13 +70,32 @@ Public Class DeviceTests
                        device.Expect("write 14 = 9")
                        device.Expect("write 20 = 3")
                        device.Expect("write 161 = 3")
+                       ReadDevice(form)
+                       Assert.Equal("Truss", form.DevName.Text)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadsGoToTheSelectedUnitNumber()
+        Using device As New StandIn
+            OnForm(Sub(form)
+                       Connect(form)
+                       form.tabs.SelectedTab = form.tabBRANODOR
                        form.UnitNumSettings.Value = 3
                        Answering(Sub() form.butSetUnitNum.PerformClick())
                        Assert.Contains(Boxes, Function(b) b.StartsWith("Set Unit Num?"))
                        device.Expect("write 39 = 3")
-                       ReadDevice(form)
+                       form.UnitNumSettings.Value = 5
+                       form.ReadRetries.Value = 2
+                       Answering(Sub() form.butReadType.PerformClick())
+                       device.Expect("unit 5 not this device")
+                       Assert.Equal(COM_ERROR, ComErrors)
+                       Assert.Equal("Not Connected", form.ComStatus.Text)
+                       form.UnitNumSettings.Value = 3
+                       Answering(Sub() form.butReadType.PerformClick())
+                       Assert.Equal(COM_NO_ERRORS, ComErrors)
                        Assert.Equal("3", form.ReturnedUnitNum.Text)
-                       Assert.Equal("Truss", form.DevName.Text)
                    End Sub)
         End Using
     End Sub
@@ -125,14 +139,7 @@ Public Class DeviceTests
         Using device As New StandIn
             OnForm(Sub(form)
                        Connect(form)
-                       ' A unit number that no device has gets no answer
-                       Global.TorreZo.UnitNum = 7
                        form.ReadRetries.Value = 2
-                       ReadDevice(form)
-                       device.Expect("unit 7 not this device")
-                       Assert.Equal(COM_ERROR, ComErrors)
-                       Assert.Equal("Not Connected", form.ComStatus.Text)
-                       Global.TorreZo.UnitNum = 0
                        device.Stop()
                        ReadDevice(form)
                        Assert.Equal(COM_ERROR, ComErrors)
@@ -196,16 +203,20 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub EnableBoxesOpensWhatTheDeviceTypeHas()
+    Public Sub ATypePickedInDemoModeShowsAndOpensItsBoxes()
         OnForm(Sub(form)
-                   form.EnableBoxes(DEVTYPE_DMX2DIM, 0)
+                   form.chkDemoMode.Checked = True
+                   Assert.True(form.DevType.Enabled)
+                   form.TxRx.SelectedIndex = 0
+                   form.DevType.SelectedIndex = DEVTYPE_DMX2DIM
+                   Assert.Equal("DMX2dim", form.DevType2.Text)
                    Assert.True(form.boxDimB.Enabled)
                    Assert.False(form.boxDimC.Enabled)
                    Assert.Equal(1, form.TxRx.SelectedIndex)
-                   form.EnableBoxes(DEVTYPE_DMX4DIM, 0)
+                   form.DevType.SelectedIndex = DEVTYPE_DMX4DIM
                    Assert.True(form.boxDimD.Enabled)
                    Assert.False(form.TxRx.Enabled)
-                   form.EnableBoxes(DEVTYPE_DMXIOR3, 0)
+                   form.DevType.SelectedIndex = DEVTYPE_DMXIOR3
                    Assert.False(form.boxDimA.Enabled)
                    Assert.True(form.TxRx.Enabled)
                End Sub)

@@ -33,6 +33,18 @@ Module Harness
         Return folder
     End Function
 
+    ' A new folder whose ID hash file holds these IDs
+    Function SavedIDFile(id0 As Integer, id1 As Integer, id2 As Integer) As String
+        Dim folder = NewFolder()
+        OnForm(Sub(form)
+                   form.UpDwnID0.Value = id0
+                   form.UpDwnID1.Value = id1
+                   form.UpDwnID2.Value = id2
+                   form.WriteIDhash("rc4m.idh")
+               End Sub, folder)
+        Return folder
+    End Function
+
     ' The folder holds the ID hash file; a new form is shown there and disposed after the body
     Sub OnForm(body As Action(Of Global.TorreZo.TorreZo), Optional folder As String = Nothing)
         Dim failure As Exception = Nothing
@@ -58,13 +70,18 @@ Module Harness
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ' Runs a step, answering OK to each message box it shows
-    Sub Answering(body As Action)
+    ' Runs a step, answering OK to each message box it shows and giving the file to a file dialog
+    Sub Answering(body As Action, Optional fileName As String = Nothing)
         Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler answer.Tick, Sub()
                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
                                         Boxes.Add(box.Text & ": " & box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
                                         box.DialogResult = DialogResult.OK
+                                    Next
+                                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                                        Dim parts = Descendants(dialog)
+                                        parts.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                        parts.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
                                     Next
                                 End Sub
         answer.Start()
@@ -75,6 +92,10 @@ Module Harness
             answer.Dispose()
         End Try
     End Sub
+
+    Private Function Descendants(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) Descendants(c).Prepend(c))
+    End Function
 
     ' Clicks the stand-in's port, which opens it and configures the radio
     Sub Connect(form As Global.TorreZo.TorreZo)

@@ -32,6 +32,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub LoadIDFileReadsTheIDsOfASavedFile()
+        Dim saved = SavedIDFile(&H1234, &H2345, &H3456)
+        OnForm(Sub(form)
+                   Assert.False(form.butWriteIDs.Enabled)
+                   Answering(Sub() form.butLoadIDfile.PerformClick(), Path.Combine(saved, "rc4m.idh"))
+                   Assert.Equal(CDec(&H1234), form.UpDwnID0.Value)
+                   Assert.Equal(CDec(&H3456), form.UpDwnID2.Value)
+                   Assert.True(form.butWriteIDs.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AHashFileThatDoesNotDecodeShowsTheFirstTimeMessage()
         Dim folder = NewFolder()
         File.WriteAllBytes(Path.Combine(folder, "rc4m.idh"), Enumerable.Repeat(CByte(7), 120).ToArray())

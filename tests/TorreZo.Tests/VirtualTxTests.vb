@@ -29,6 +29,22 @@ Public Class VirtualTxTests
     End Sub
 
     <Fact>
+    Public Sub ALevelBoxMovesItsFaderAndADoubleClickTogglesIt()
+        OnForm(Sub(form)
+                   Answering(Sub() form.tabs.SelectedTab = form.tabTX)
+                   form.dmxch3.Value = 30
+                   form.lev3.Value = 77
+                   Assert.Equal(77, form.slide3.Value)
+                   Assert.Equal(77, dmxOut(29))
+                   Dim doubleClick = Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.lev3.Controls(1), {EventArgs.Empty})
+                   doubleClick()
+                   Assert.Equal(0, dmxOut(29))
+                   doubleClick()
+                   Assert.Equal(255, form.slide3.Value)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheFrameRateSetsTheConfigPeriod()
         Using device As New StandIn
             OnForm(Sub(form)
