@@ -144,7 +144,8 @@ Partial Public Class TorreZo
         ConfigureRadio()
     End Sub
 
-    Private Sub rfType_Click(sender As Object, e As EventArgs) Handles rfType2400.Click, rfType900.Click, chkDemoMode.CheckedChanged
+    ' The RF type or Demo Mode changes what XBconfig sets up
+    Private Sub RadioChoice_Changed(sender As Object, e As EventArgs) Handles rfType2400.Click, rfType900.Click, chkDemoMode.CheckedChanged
         rfCntlDisplay()
         ConfigureRadio()
     End Sub
@@ -291,7 +292,7 @@ Partial Public Class TorreZo
         CType(Controls.Find("slide" & sender.Name.Substring("lev".Length), True)(0), TrackBar).Value = sender.Value
     End Sub
 
-    Private Sub JoinLevelBoxes(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub JoinControls_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Mono stacks Read Device under the tab row that it sits on
         butReadType.BringToFront()
         For fader = 1 To 16
