@@ -1192,8 +1192,7 @@ Module BRANODOR_send_receive
             If i > 999999 Then                                          'limit range
                 i = 100000
             End If
-            ' Str puts a leading space before positive numbers; Mid from position 2 drops it.
-            SerNum = Mid(Str(i), 2)                                     'change value to string
+            SerNum = Format(i, "000000")                                'change value to a 6-digit string
             Mid(TorreZo.SerNum.Text, Len(TorreZo.SerNum.Text) - 5) = SerNum                    'display values on screen
             TorreZo.progBar.Refresh()
             TorreZo.SerNum.Refresh()
@@ -1215,7 +1214,7 @@ Module BRANODOR_send_receive
             ElseIf i = 100000 Then
                 i = 999999
             End If
-            SerNum = Mid(Str(i), 2)                                     'change value to string
+            SerNum = Format(i, "000000")                                'change value to a 6-digit string
             Mid(TorreZo.SerNum.Text, Len(TorreZo.SerNum.Text) - 5) = SerNum                    'display values on screen
             TorreZo.progBar.Refresh()
             TorreZo.SerNum.Refresh()
