@@ -1043,4 +1043,8 @@ Partial Class TorreZo
         Me.InitializeComponentPart6()
     End Sub
 
+#Region " Codice generato da Progettazione Windows Form "
+
+#End Region
+
 End Class
