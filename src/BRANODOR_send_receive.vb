@@ -220,11 +220,11 @@ Module BRANODOR_send_receive
 
     Public Function get_E2data8(ByVal E2addr As Byte, ByVal max As Byte) As Byte
         If (TorreZo.DeviceFirmwareVersion < 3000 Or UnitNum = 0) Then
-            ' Clamps the byte read to max; passing XFADE (255) leaves it unchanged. A failed read
+            ' Clamps the byte read to max; passing 255 leaves it unchanged. A failed read
             ' gives 0 whatever max is.
-            Return Math.Min(CByte(get_E2data8_legacy(E2addr)), max)
+            Return Math.Min(get_E2data8_legacy(E2addr), max)
         Else
-            Return Math.Min(CByte(get_E2data8_UnitNum(UnitNum, E2addr)), max)
+            Return Math.Min(get_E2data8_UnitNum(UnitNum, E2addr), max)
         End If
     End Function
 
@@ -409,7 +409,7 @@ Module BRANODOR_send_receive
             ' The read-back goes through get_E2data8, which chooses between the legacy and
             ' unit-numbered read by the same test as send_E2data8. A write is therefore checked
             ' with the matching packet format. A failed read returns 0 and sets ComErrors.
-            returndata = get_E2data8(E2addr, XFADE)     'Read the value back
+            returndata = get_E2data8(E2addr, 255)     'Read the value back
             retries = retries - 1                                 'Decrement number of retries available
             TorreZo.sendRetries.Text = Str(retries)
             TorreZo.sendRetries.Refresh()
@@ -467,7 +467,7 @@ Module BRANODOR_send_receive
 
             delay_ms(TorreZo.E2WriteTime.Value)      'Allow time for write
 
-            returndata = get_E2data8(E2addr, XFADE)     'Read the value back
+            returndata = get_E2data8(E2addr, 255)     'Read the value back
             retries = retries - 1                                 'Decrement number of retries available
             TorreZo.sendRetries.Text = Str(retries)
             TorreZo.sendRetries.Refresh()
@@ -484,8 +484,8 @@ Module BRANODOR_send_receive
 
         ' Reads the pair laid out by send_E2data16, one request per byte. Results above max come
         ' back as max, e.g. 65535 with max 1023 returns 1023.
-        bytetempM = get_E2data8(E2addr + 1, XFADE)
-        bytetempL = get_E2data8(E2addr, XFADE)   ' Two calls necessary for a 16 bit value   
+        bytetempM = get_E2data8(E2addr + 1, 255)
+        bytetempL = get_E2data8(E2addr, 255)   ' Two calls necessary for a 16 bit value   
         returnval = Make16(bytetempM, bytetempL)
         If (returnval > max) Then
             Return (max)
@@ -503,8 +503,8 @@ Module BRANODOR_send_receive
         Dim bytetempL As Byte
         Dim returnval As UInt16
 
-        bytetempM = get_E2data8(E2addr + 1, XFADE)
-        bytetempL = get_E2data8(E2addr, XFADE)   ' Two calls necessary for a 16 bit value   
+        bytetempM = get_E2data8(E2addr + 1, 255)
+        bytetempL = get_E2data8(E2addr, 255)   ' Two calls necessary for a 16 bit value   
         returnval = Make16(bytetempL, bytetempM)
         Return (returnval)
     End Function
@@ -519,10 +519,10 @@ Module BRANODOR_send_receive
         Dim bytetempL As Byte
         Dim returnval As UInt32
 
-        bytetemp3 = get_E2data8(E2addr + 3, XFADE)
-        bytetemp2 = get_E2data8(E2addr + 2, XFADE)
-        bytetempM = get_E2data8(E2addr + 1, XFADE)
-        bytetempL = get_E2data8(E2addr, XFADE)
+        bytetemp3 = get_E2data8(E2addr + 3, 255)
+        bytetemp2 = get_E2data8(E2addr + 2, 255)
+        bytetempM = get_E2data8(E2addr + 1, 255)
+        bytetempL = get_E2data8(E2addr, 255)
         returnval = Make32(bytetemp3, bytetemp2, bytetempM, bytetempL)
         Return (returnval)
 
@@ -604,10 +604,9 @@ Module BRANODOR_send_receive
                 Next
                 ChkSum = ((Math.Round(ChkSum) Xor 255) And 255)
 
-                ' A valid reply starts with 170 (HSLW, the same value as the 0xAA start byte) and
-                ' 177. It carries the value in byte 3 and the inverted-sum checksum of bytes 0 to
-                ' 3 in byte 4.
-                If (((DataRecBuffer(0) = HSLW) And (DataRecBuffer(1) = 177)) And (DataRecBuffer(4) = ChkSum)) Then
+                ' A valid reply starts with 170 (the 0xAA start byte) and 177. It carries the value
+                ' in byte 3 and the inverted-sum checksum of bytes 0 to 3 in byte 4.
+                If (((DataRecBuffer(0) = 170) And (DataRecBuffer(1) = 177)) And (DataRecBuffer(4) = ChkSum)) Then
                     TorreZo.is_connected()
                     success = True
                 Else
@@ -717,7 +716,7 @@ Module BRANODOR_send_receive
 
                 ' The reply code is 178 instead of 177. The value is in byte 4, and the checksum
                 ' over bytes 0 to 4 is in byte 5.
-                If (((DataRecBuffer(0) = HSLW) And (DataRecBuffer(1) = 178)) And (DataRecBuffer(5) = ChkSum)) Then
+                If (((DataRecBuffer(0) = 170) And (DataRecBuffer(1) = 178)) And (DataRecBuffer(5) = ChkSum)) Then
                     TorreZo.is_connected()
                     success = True
                 Else
@@ -757,7 +756,7 @@ Module BRANODOR_send_receive
 
         ' The high nibble of time and one bit per LED share a byte: time 100 (0x64) with led1 and
         ' led2 on gives 0x60 + 2 + 4 = 0x66.
-        tempbyte = CByte(((time And 240) + (led0 And 1) * 1 + (led1 And 1) * 2 + (led2 And 1) * 4 + (led3 And 1) * 8) And XFADE)
+        tempbyte = CByte(((time And 240) + (led0 And 1) * 1 + (led1 And 1) * 2 + (led2 And 1) * 4 + (led3 And 1) * 8) And &HFF)
         DataBuffer(0) = Convert.ToInt32("AA", 16)
         ' Same 5E command as send_action_legacy, which sends 0 in byte 2 and the action in byte 3.
         ' Here the LED byte goes in byte 2 and byte 3 is 0. This packet never carries a unit
@@ -864,7 +863,7 @@ Module BRANODOR_send_receive
         Dim ID2FbakConf As Single = 0
         Dim ID2UbakConf As Single = 0
 
-        TorreZo.progBar.Value = PACK_END_DELAY
+        TorreZo.progBar.Value = 10
 
         send_E2data16(E2ID0F, TorreZo.UpDwnID0.Value)                'Write ID0 Fixed
         IDFbakConf = get_E2data16(E2ID0F, 65535)                        'Read back ID0 Fixed
@@ -1138,7 +1137,7 @@ Module BRANODOR_send_receive
         For i = 0 To 19
             ' Each of the 20 bytes is a separate request with its own retries. The first failed
             ' read blanks the box and stops.
-            SerNum = get_E2data8(E2SERNUM + i, XFADE)
+            SerNum = get_E2data8(E2SERNUM + i, 255)
             If ComErrors <> COM_NO_ERRORS Then
                 TorreZo.SerNum.Text = ""
                 TorreZo.SerNum.Refresh()
@@ -1231,7 +1230,7 @@ Module BRANODOR_send_receive
         TorreZo.DevName.Refresh()
 
         For i = 0 To 19
-            DevName = get_E2data8(E2DEVNAME + i, XFADE)
+            DevName = get_E2data8(E2DEVNAME + i, 255)
             If ComErrors <> COM_NO_ERRORS Then
                 TorreZo.DevName.Text = ""
                 TorreZo.DevName.Refresh()
@@ -1308,7 +1307,7 @@ Module BRANODOR_send_receive
         Dim i As Byte
         Dim ChkSum As UInt16
 
-        DataBuffer(0) = HSLW
+        DataBuffer(0) = 170
         DataBuffer(1) = 89
         DataBuffer(2) = 0
         ' The period goes out as three bytes, index 2 first, then the channel count as two bytes,
@@ -1325,7 +1324,7 @@ Module BRANODOR_send_receive
         Next
         ' And binds tighter than Xor, so this is (sum And 255) Xor 255, the same checksum as the
         ' other packets.
-        DataBuffer(8) = ChkSum And XFADE Xor XFADE
+        DataBuffer(8) = ChkSum And &HFF Xor &HFF
 
         Try
             TorreZo.SerialPort.DiscardInBuffer()
@@ -1343,7 +1342,7 @@ Module BRANODOR_send_receive
         Dim ChkSum As UInt16 = 0
         Dim i As Byte
 
-        DataBuffer(0) = HSLW
+        DataBuffer(0) = 170
         ChkSum = ChkSum + DataBuffer(0)
         ' The command byte is 80 plus the group, so 80 to 87.
         DataBuffer(1) = 80 + Group
@@ -1379,26 +1378,26 @@ Module BRANODOR_send_receive
     ''' at 114.
     ''' </summary>
     Public Sub Write900mask()
-        send_E2data8(106, TorreZo.FHSSmask0.Value)
-        send_E2data8(107, TorreZo.FHSSmask1.Value)
-        send_E2data8(108, TorreZo.FHSSmask2.Value)
-        send_E2data8(109, TorreZo.FHSSmask3.Value)
-        send_E2data8(110, TorreZo.FHSSmask4.Value)
-        send_E2data8(111, TorreZo.FHSSmask5.Value)
-        send_E2data8(112, TorreZo.FHSSmask6.Value)
-        send_E2data8(113, TorreZo.FHSSmask7.Value)
+        send_E2data8(E2CHMASK900, TorreZo.FHSSmask0.Value)
+        send_E2data8(E2CHMASK900 + 1, TorreZo.FHSSmask1.Value)
+        send_E2data8(E2CHMASK900 + 2, TorreZo.FHSSmask2.Value)
+        send_E2data8(E2CHMASK900 + 3, TorreZo.FHSSmask3.Value)
+        send_E2data8(E2CHMASK900 + 4, TorreZo.FHSSmask4.Value)
+        send_E2data8(E2CHMASK900 + 5, TorreZo.FHSSmask5.Value)
+        send_E2data8(E2CHMASK900 + 6, TorreZo.FHSSmask6.Value)
+        send_E2data8(E2CHMASK900 + 7, TorreZo.FHSSmask7.Value)
     End Sub
 
     Public Sub Read900mask()
         ' Each mask byte is read with its own retries, and a failed read puts 0 in that control.
-        TorreZo.FHSSmask0.Value = get_E2data8(106, XFADE)
-        TorreZo.FHSSmask1.Value = get_E2data8(107, XFADE)
-        TorreZo.FHSSmask2.Value = get_E2data8(108, XFADE)
-        TorreZo.FHSSmask3.Value = get_E2data8(109, XFADE)
-        TorreZo.FHSSmask4.Value = get_E2data8(110, XFADE)
-        TorreZo.FHSSmask5.Value = get_E2data8(111, XFADE)
-        TorreZo.FHSSmask6.Value = get_E2data8(112, XFADE)
-        TorreZo.FHSSmask7.Value = get_E2data8(113, XFADE)
+        TorreZo.FHSSmask0.Value = get_E2data8(E2CHMASK900, 255)
+        TorreZo.FHSSmask1.Value = get_E2data8(E2CHMASK900 + 1, 255)
+        TorreZo.FHSSmask2.Value = get_E2data8(E2CHMASK900 + 2, 255)
+        TorreZo.FHSSmask3.Value = get_E2data8(E2CHMASK900 + 3, 255)
+        TorreZo.FHSSmask4.Value = get_E2data8(E2CHMASK900 + 4, 255)
+        TorreZo.FHSSmask5.Value = get_E2data8(E2CHMASK900 + 5, 255)
+        TorreZo.FHSSmask6.Value = get_E2data8(E2CHMASK900 + 6, 255)
+        TorreZo.FHSSmask7.Value = get_E2data8(E2CHMASK900 + 7, 255)
     End Sub
 
     ''' <summary>

@@ -162,7 +162,7 @@ Partial Class TorreZo
         '
         Me.butReadType.Location = New System.Drawing.Point(488, 6)
         Me.butReadType.Name = "butReadType"
-        Me.butReadType.Size = New System.Drawing.Size(HASH_ADDR0, 24)
+        Me.butReadType.Size = New System.Drawing.Size(90, 24)
         Me.butReadType.TabIndex = 1
         Me.butReadType.Text = "Read Device"
         Me.butReadType.UseVisualStyleBackColor = True
@@ -296,7 +296,7 @@ Partial Class TorreZo
         Me.NumericUpDown3.Size = New System.Drawing.Size(59, 20)
         Me.NumericUpDown3.TabIndex = 0
         Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.NumericUpDown3.Value = New Decimal(New Integer() {HASH_ADD, 0, 0, 0})
+        Me.NumericUpDown3.Value = New Decimal(New Integer() {12288, 0, 0, 0})
         '
         'Label10
         '
@@ -399,7 +399,7 @@ Partial Class TorreZo
         Me.NumericUpDown6.Size = New System.Drawing.Size(59, 20)
         Me.NumericUpDown6.TabIndex = 0
         Me.NumericUpDown6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.NumericUpDown6.Value = New Decimal(New Integer() {HASH_ADD, 0, 0, 0})
+        Me.NumericUpDown6.Value = New Decimal(New Integer() {12288, 0, 0, 0})
         '
         'diagDec
         '

@@ -92,7 +92,7 @@ Partial Public Class TorreZo
             writer.Write(New Byte(HASH_ADDR2 + 7) {})
             For i = 0 To 2
                 writer.Seek(HashAddresses(i), SeekOrigin.Begin)
-                writer.Write(CLng(CInt(ids(i)) * HASH_MULT + HASH_ADD) Xor HASH_XOR)
+                writer.Write(CInt(ids(i)) * HASH_MULT + HASH_ADD Xor HASH_XOR)
             Next
         End Using
     End Sub
@@ -212,7 +212,7 @@ Partial Public Class TorreZo
         DimCcurve.SelectedIndex = get_E2data8(E2DIM2CURVE, MAX_E2DIMCURVE)
         dimDdmx.Value = get_E2data16(E2DIM3CHAN, 511) + 1
         DimDcurve.SelectedIndex = get_E2data8(E2DIM3CURVE, MAX_E2DIMCURVE)
-        ReturnedUnitNum.Text = get_E2data8(E2UNITNUM, XFADE)
+        ReturnedUnitNum.Text = get_E2data8(E2UNITNUM, 255)
         IncProgBar(13)
         ReadGlobalEn()
         Read900mask()
