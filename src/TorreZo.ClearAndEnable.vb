@@ -347,11 +347,11 @@ Partial Public Class TorreZo
 
         ' The HSL scale enables, DimCSource, DimDSource and the two scale labels are not reset at
         ' the top, so they keep whatever the last type 3 or type 4/11 call set.
-        If type = 3 Then
+        If type = DEVTYPE_DMX2DIM Then
             ' Pins the TxRx selection to item 1 while the list stays disabled, so the user cannot
             ' change it; only type 2 enables TxRx.
-            TxRx.SelectedIndex = 1
-            txrxmode = 1
+            TxRx.SelectedIndex = MODE_RX
+            txrxmode = MODE_RX
             IDsel.Enabled = true
             boxOneTouch.Enabled = true
             boxDimA.Enabled = true
@@ -367,9 +367,9 @@ Partial Public Class TorreZo
 
 
         End If
-        If type = 4 Or type = 11 Then
-            TxRx.SelectedIndex = 1
-            txrxmode = 1
+        If type = DEVTYPE_DMX4DIM Or type = DEVTYPE_DMX4SERVO Then
+            TxRx.SelectedIndex = MODE_RX
+            txrxmode = MODE_RX
             IDsel.Enabled = true
             boxOneTouch.Enabled = true
             boxDimA.Enabled = true
@@ -385,35 +385,35 @@ Partial Public Class TorreZo
             DimCSource.Enabled = true
             DimDSource.Enabled = true
         End If
-        If type = 2 Then
+        If type = DEVTYPE_DMXIOR3 Then
             TxRx.Enabled = true
             RFpow.Enabled = true
             ChGroups.Enabled = true
             IDsel.Enabled = true
 
         End If
-        If type = 7 Or type = 12 Then
-            TxRx.SelectedIndex = 1
-            txrxmode = 1
+        If type = DEVTYPE_DMXI2C Or type = DEVTYPE_DMXPIX Then
+            TxRx.SelectedIndex = MODE_RX
+            txrxmode = MODE_RX
             IDsel.Enabled = true
         End If
-        If type = 8 Then
-            TxRx.SelectedIndex = 1
-            txrxmode = 1
-            IDsel.Enabled = true
-            boxOneTouch.Enabled = true
-            boxDimA.Enabled = true
-        End If
-        If type = 9 Then
-            TxRx.SelectedIndex = 1
-            txrxmode = 1
+        If type = DEVTYPE_DMXFB Then
+            TxRx.SelectedIndex = MODE_RX
+            txrxmode = MODE_RX
             IDsel.Enabled = true
             boxOneTouch.Enabled = true
             boxDimA.Enabled = true
         End If
-        If type = 10 Then
-            TxRx.SelectedIndex = 1
-            txrxmode = 1
+        If type = DEVTYPE_DMX2FLKR Then
+            TxRx.SelectedIndex = MODE_RX
+            txrxmode = MODE_RX
+            IDsel.Enabled = true
+            boxOneTouch.Enabled = true
+            boxDimA.Enabled = true
+        End If
+        If type = DEVTYPE_DMX4FLKR Then
+            TxRx.SelectedIndex = MODE_RX
+            txrxmode = MODE_RX
             IDsel.Enabled = true
             boxOneTouch.Enabled = true
             boxDimA.Enabled = true
@@ -421,7 +421,7 @@ Partial Public Class TorreZo
 
         ' This firmware check runs after the type blocks so it can add to what they enabled. While
         ' the value set by ClearDisplay is in place, this test passes for type 12.
-        If type = 12 And DeviceFirmwareVersion > 4070 Then
+        If type = DEVTYPE_DMXPIX And DeviceFirmwareVersion > 4070 Then
             boxOneTouch.Enabled = true
         End If
         If DeviceFirmwareVersion >= 4000 Then

@@ -171,7 +171,7 @@ Partial Public Class TorreZo
         ' Each index must be within the item list of its combo box, or the assignment throws.
         DevType.SelectedIndex = 0
         DevType2.Text = ""
-        TxRx.SelectedIndex = 1
+        TxRx.SelectedIndex = MODE_RX
         RFpow.SelectedIndex = 0
         ChGroups.SelectedIndex = 0
         IDsel.SelectedIndex = 0
