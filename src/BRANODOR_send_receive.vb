@@ -501,12 +501,10 @@ Module BRANODOR_send_receive
     Public Function get_E2data16_RevBytes(ByVal E2addr As Byte) As UInt16
         Dim bytetempM As Byte
         Dim bytetempL As Byte
-        Dim returnval As UInt16
 
         bytetempM = get_E2data8(E2addr + 1, 255)
         bytetempL = get_E2data8(E2addr, 255)   ' Two calls necessary for a 16 bit value   
-        returnval = Make16(bytetempL, bytetempM)
-        Return (returnval)
+        Return (Make16(bytetempL, bytetempM))
     End Function
 
     ''' <summary>
@@ -517,14 +515,12 @@ Module BRANODOR_send_receive
         Dim bytetemp2 As Byte
         Dim bytetempM As Byte
         Dim bytetempL As Byte
-        Dim returnval As UInt32
 
         bytetemp3 = get_E2data8(E2addr + 3, 255)
         bytetemp2 = get_E2data8(E2addr + 2, 255)
         bytetempM = get_E2data8(E2addr + 1, 255)
         bytetempL = get_E2data8(E2addr, 255)
-        returnval = Make32(bytetemp3, bytetemp2, bytetempM, bytetempL)
-        Return (returnval)
+        Return (Make32(bytetemp3, bytetemp2, bytetempM, bytetempL))
 
     End Function
 
@@ -856,8 +852,8 @@ Module BRANODOR_send_receive
     ''' FAIL per ID.
     ''' </summary>
     Public Sub WriteIDs()
-        Dim IDFbakConf As Single = 0
-        Dim IDUbakConf As Single = 0
+        Dim ID0FbakConf As Single = 0
+        Dim ID0UbakConf As Single = 0
         Dim ID1FbakConf As Single = 0
         Dim ID1UbakConf As Single = 0
         Dim ID2FbakConf As Single = 0
@@ -866,25 +862,25 @@ Module BRANODOR_send_receive
         TorreZo.progBar.Value = 10
 
         send_E2data16(E2ID0F, TorreZo.UpDwnID0.Value)                'Write ID0 Fixed
-        IDFbakConf = get_E2data16(E2ID0F, 65535)                        'Read back ID0 Fixed
+        ID0FbakConf = get_E2data16(E2ID0F, 65535)                        'Read back ID0 Fixed
         ' A read failure stops here, and the remaining IDs keep their earlier display and
         ' PASS/FAIL text.
         If ComErrors <> COM_NO_ERRORS Then Exit Sub
 
-        TorreZo.ID0F.Text = Hex(IDFbakConf)
+        TorreZo.ID0F.Text = Hex(ID0FbakConf)
         TorreZo.ID0F.Refresh()
         TorreZo.IncProgBar(5)
 
         send_E2data16(E2ID0U, TorreZo.UpDwnID0.Value)                'Write ID0 Updatable
-        IDUbakConf = get_E2data16(E2ID0U, 65535)                        'Read back ID0 Updatable
+        ID0UbakConf = get_E2data16(E2ID0U, 65535)                        'Read back ID0 Updatable
         If ComErrors <> COM_NO_ERRORS Then Exit Sub
 
-        TorreZo.ID0U.Text = Hex(IDUbakConf)
+        TorreZo.ID0U.Text = Hex(ID0UbakConf)
         TorreZo.ID0U.Refresh()
         TorreZo.IncProgBar(5)
 
         ' An ID passes only if both the fixed and the updatable copy read back equal to the entry.
-        If ((IDFbakConf = TorreZo.UpDwnID0.Value) And (IDUbakConf = TorreZo.UpDwnID0.Value)) Then
+        If ((ID0FbakConf = TorreZo.UpDwnID0.Value) And (ID0UbakConf = TorreZo.UpDwnID0.Value)) Then
             TorreZo.ID0conf.Text = "PASS"
             TorreZo.ID0conf.ForeColor = Color.Green
         Else
@@ -1269,7 +1265,6 @@ Module BRANODOR_send_receive
 
     Public Sub WriteATSC()
         Dim temp As UInt16 = 0
-        Dim bytetemp As Byte = 0
 
         temp += TestCheckBox(TorreZo.ChEn11, 1) * (1 << 0)
         temp += TestCheckBox(TorreZo.ChEn12, 1) * (1 << 1)
@@ -1292,8 +1287,7 @@ Module BRANODOR_send_receive
         temp = temp And &H1FFE
 
         send_E2data16(E2ATSC, temp)
-        ' bytetemp is never changed, so E2ATCH is always written as 0.
-        send_E2data8(E2ATCH, bytetemp)
+        send_E2data8(E2ATCH, 0)
 
     End Sub
 

@@ -310,7 +310,7 @@ Partial Public Class TorreZo
     ''' On close it sends a zeroed DMX config packet, resets the radio and closes the port if it is
     ''' open, and then saves the ID list.
     ''' </summary>
-    Private Sub MainApp_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub TorreZo_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         SendDMXconfigPacket(0, 0)
         SendDMXconfigPacket(0, 0) 'send it twice, the first one seems to drop alot

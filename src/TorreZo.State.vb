@@ -4,8 +4,6 @@ Imports System.Timers
 Partial Public Class TorreZo
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Public FirstRunFlag = 1
     Public AvailIDcount As Integer = 3
     ''' <summary>

@@ -4,7 +4,6 @@ Option Explicit On
 Partial Public Class TorreZo
     Inherits System.Windows.Forms.Form
 
-    'MOVED DESIGNER CODE
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
